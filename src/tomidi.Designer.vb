@@ -59,7 +59,7 @@ Partial Class tomidi
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
-        Me.BackgroundImage = My.Resources.Resources.simple_background_by_ixvetia_d429kq7
+        Me.BackgroundImage = My.Resources.Resources.simple_background_by_g123u_d429kq7
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(211, 135)
         Me.Controls.Add(Me.Button3)

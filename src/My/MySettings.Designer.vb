@@ -39,4 +39,14 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.EO_Editor.My.MySettings
+            Get
+                Return Global.EO_Editor.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
