@@ -94,9 +94,9 @@ Public Class Form5
             save_.ShowDialog()
             ' Each file is whatever its box currently shows, so saving before Draw writes the bare
             ' backgrounds. Files in the chosen folder with these names are replaced.
-            normal_img.Image.Save(save_.SelectedPath + "\" + "normal" + ".jpg")
-            hover_img.Image.Save(save_.SelectedPath + "\" + "hover" + ".jpg")
-            click_img.Image.Save(save_.SelectedPath + "\" + "click" + ".jpg")
+            normal_img.Image.Save(save_.SelectedPath + "/" + "normal" + ".jpg")
+            hover_img.Image.Save(save_.SelectedPath + "/" + "hover" + ".jpg")
+            click_img.Image.Save(save_.SelectedPath + "/" + "click" + ".jpg")
         Catch ex As Exception
 
         End Try

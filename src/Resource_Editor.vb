@@ -17,14 +17,14 @@ Public Class Resource_Editor
         ListBox1.Items.Clear()
         ' GetFiles returns full paths and throws if the folder does not exist. Nothing here
         ' catches that.
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\tilesets")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/tilesets")
 
         For Each CharFilename As String In CharFiles
             ' This strips the folder prefix so only the file name is listed. For example, with
-            ' StartupPath "C:\Tool", "C:\Tool\data files\graphics\tilesets\grass.png" becomes
-            ' "grass.png". The prefix must equal the GetFiles path plus a trailing backslash, and
+            ' StartupPath "/tool", "/tool/data files/graphics/tilesets/grass.png" becomes
+            ' "grass.png". The prefix must equal the GetFiles path plus a trailing slash, and
             ' Replace is case-sensitive.
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\tilesets\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/tilesets/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -39,20 +39,20 @@ Public Class Resource_Editor
         Select Case selected
             Case "tileset"
                 ' Image.FromFile keeps the file open for as long as the image is held.
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\tilesets\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/tilesets/" & ListBox1.Text)
             Case "characters"
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\characters\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/characters/" & ListBox1.Text)
             Case "items"
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\items\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/items/" & ListBox1.Text)
             Case "spells"
                 ' The "spells" tag reads from the spellicons folder.
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\spellicons\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/spellicons/" & ListBox1.Text)
             Case "animations"
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\animations\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/animations/" & ListBox1.Text)
             Case "paperdolls"
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\paperdolls\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/paperdolls/" & ListBox1.Text)
             Case "faces"
-                PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\faces\" & ListBox1.Text)
+                PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/faces/" & ListBox1.Text)
         End Select
     End Sub
 
@@ -70,41 +70,41 @@ Public Class Resource_Editor
                 ' The window is shown first, the image is assigned next, and autodetect is called
                 ' only after the image is in place.
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\tilesets\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/tilesets/" & ListBox1.Text)
                 Form2.autodetect()
             Case "characters"
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\characters\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/characters/" & ListBox1.Text)
                 Form2.autodetect()
             Case "items"
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\items\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/items/" & ListBox1.Text)
                 Form2.autodetect()
             Case "spells"
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\spellicons\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/spellicons/" & ListBox1.Text)
                 Form2.autodetect()
             Case "animations"
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\animations\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/animations/" & ListBox1.Text)
                 Form2.autodetect()
             Case "paperdolls"
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\paperdolls\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/paperdolls/" & ListBox1.Text)
                 Form2.autodetect()
             Case "faces"
                 Form2.Show()
-                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "\data files\graphics\faces\" & ListBox1.Text)
+                Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/faces/" & ListBox1.Text)
                 Form2.autodetect()
         End Select
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         ListBox1.Items.Clear()
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\characters")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/characters")
 
         For Each CharFilename As String In CharFiles
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\characters\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/characters/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -113,10 +113,10 @@ Public Class Resource_Editor
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         ListBox1.Items.Clear()
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\items")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/items")
 
         For Each CharFilename As String In CharFiles
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\items\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/items/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -125,10 +125,10 @@ Public Class Resource_Editor
 
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         ListBox1.Items.Clear()
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\spellicons")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/spellicons")
 
         For Each CharFilename As String In CharFiles
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\spellicons\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/spellicons/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -137,10 +137,10 @@ Public Class Resource_Editor
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         ListBox1.Items.Clear()
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\animations")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/animations")
 
         For Each CharFilename As String In CharFiles
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\animations\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/animations/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -149,10 +149,10 @@ Public Class Resource_Editor
 
     Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
         ListBox1.Items.Clear()
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\paperdolls")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/paperdolls")
 
         For Each CharFilename As String In CharFiles
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\paperdolls\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/paperdolls/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -161,10 +161,10 @@ Public Class Resource_Editor
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
         ListBox1.Items.Clear()
-        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\faces")
+        Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/faces")
 
         For Each CharFilename As String In CharFiles
-            Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\faces\", "")
+            Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/faces/", "")
 
             ListBox1.Items.Add(a)
         Next CharFilename
@@ -188,74 +188,74 @@ Public Class Resource_Editor
                     ' SafeFileName is the bare file name, so the copy keeps its name. This
                     ' CopyFile overload does not overwrite, and it throws if the target already
                     ' exists.
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\tilesets\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/tilesets/" & FD.SafeFileName)
                     ' Reloading clears the selection, and the preview handler's -1 guard covers
                     ' that.
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\tilesets")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/tilesets")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\tilesets\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/tilesets/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
                 Case "characters"
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\characters\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/characters/" & FD.SafeFileName)
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\characters")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/characters")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\characters\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/characters/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
                 Case "items"
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\items\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/items/" & FD.SafeFileName)
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\items")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/items")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\items\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/items/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
                 Case "spells"
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\spellicons\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/spellicons/" & FD.SafeFileName)
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\spellicons")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/spellicons")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\spellicons\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/spellicons/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
                 Case "animations"
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\animations\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/animations/" & FD.SafeFileName)
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\animations")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/animations")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\animations\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/animations/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
                 Case "paperdolls"
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\paperdolls\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/paperdolls/" & FD.SafeFileName)
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\paperdolls")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/paperdolls")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\paperdolls\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/paperdolls/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
                 Case "faces"
-                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "\data files\graphics\faces\" & FD.SafeFileName)
+                    My.Computer.FileSystem.CopyFile(FD.FileName, Application.StartupPath & "/data files/graphics/faces/" & FD.SafeFileName)
                     ListBox1.Items.Clear()
-                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "\data files\graphics\faces")
+                    Dim CharFiles As String() = Directory.GetFiles(Application.StartupPath & "/data files/graphics/faces")
 
                     For Each CharFilename As String In CharFiles
-                        Dim a As String = CharFilename.Replace(Application.StartupPath & "\data files\graphics\faces\", "")
+                        Dim a As String = CharFilename.Replace(Application.StartupPath & "/data files/graphics/faces/", "")
 
                         ListBox1.Items.Add(a)
                     Next CharFilename
@@ -268,6 +268,31 @@ Public Class Resource_Editor
             MsgBox("Failed to add file! Check if files already exists!")
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the selected file from the folder that the list was filled from, and takes it off the
+    ''' list.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If ListBox1.SelectedIndex = -1 Then Exit Sub
+        Try
+            Dim folder As String = selected
+            Select Case selected
+                Case "tileset"
+                    folder = "tilesets"
+                Case "spells"
+                    folder = "spellicons"
+            End Select
+            ' The preview holds the file open, so it is let go before the delete.
+            Dim preview As Image = PictureBox1.Image
+            PictureBox1.Image = Nothing
+            If preview IsNot Nothing Then preview.Dispose()
+            File.Delete(Application.StartupPath & "/data files/graphics/" & folder & "/" & ListBox1.Text)
+            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+        Catch ex As Exception
+            MsgBox("Failed to remove file!")
+        End Try
     End Sub
 
 End Class
