@@ -14,6 +14,19 @@ Public Class JobTests
         Return pic
     End Function
 
+    ''' <summary>Runs act, closing each message box that it shows.</summary>
+    Private Shared Sub Dismissing(ByVal act As Action)
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            act()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub StartButtonsOpenEachTool()
         Dim main As Form1 = MyProject.Forms.Form1
@@ -80,5 +93,70 @@ Public Class JobTests
         Finally
             If made Then Directory.Delete(root, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub GuiEditorDrawsTheTemplateAtItsSize()
+        Dim editor As GUI_editor = MyProject.Forms.GUI_editor
+        editor.Show()
+        editor.RadioButton2.Checked = True
+        editor.rec_color.BackColor = Color.Red
+        editor.Button3.PerformClick()
+        Dim preview As Bitmap = CType(editor.PictureBox1.Image, Bitmap)
+        Assert.Equal(New Size(194, 270), preview.Size)
+        Assert.Equal(Color.Red.ToArgb(), preview.GetPixel(100, 110).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), preview.GetPixel(150, 240).ToArgb())
+        Assert.NotEqual(Color.Red.ToArgb(), preview.GetPixel(100, 200).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub IconMakerJoinsTwoPicturesOverTheirBackColors()
+        Dim maker As Itemnspell = MyProject.Forms.Itemnspell
+        maker.Show()
+        maker.PictureBox1.Image = Picture(48, 48, Color.Red, Color.Red, 0, 0, 0)
+        maker.PictureBox2.Image = Picture(32, 32, Color.Transparent, Color.Blue, 0, 0, 16)
+        maker.PictureBox2.BackColor = Color.Green
+        maker.Button8.PerformClick()
+        Dim icon As Bitmap = CType(maker.PictureBox3.Image, Bitmap)
+        Assert.Equal(New Size(64, 32), icon.Size)
+        Assert.Equal(Color.Red.ToArgb(), icon.GetPixel(5, 28).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), icon.GetPixel(36, 4).ToArgb())
+        Assert.Equal(Color.Green.ToArgb(), icon.GetPixel(60, 28).ToArgb())
+
+        maker.PictureBox2.Image = Nothing
+        Dismissing(Sub() maker.Button8.PerformClick())
+        Assert.Same(icon, maker.PictureBox3.Image)
+    End Sub
+
+    <Fact>
+    Public Sub ColorSelectorClearsThePickedColorForItsPicture()
+        Dim maker As Itemnspell = MyProject.Forms.Itemnspell
+        maker.PictureBox2.Image = Nothing
+        Dim selector As Form4 = MyProject.Forms.Form4
+        selector.Show()
+        selector.addimage(Picture(10, 10, Color.White, Color.Red, 2, 2, 4), "1")
+        selector.Button1.PerformClick()
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(selector.PictureBox1, {New MouseEventArgs(MouseButtons.Left, 1, 3, 3, 0)})
+        Assert.Equal(Color.Red.ToArgb(), selector.colpick.BackColor.ToArgb())
+        selector.Button2.PerformClick()
+        Dim result As Bitmap = CType(maker.PictureBox1.Image, Bitmap)
+        Assert.Equal(0, result.GetPixel(3, 3).A)
+        Assert.Equal(Color.White.ToArgb(), result.GetPixel(0, 0).ToArgb())
+        Assert.Null(maker.PictureBox2.Image)
+    End Sub
+
+    <Fact>
+    Public Sub ButtonCreatorDrawsEachStateAtThePreviewSize()
+        Dim creator As Form5 = MyProject.Forms.Form5
+        creator.Show()
+        Dim boxes As PictureBox() = {creator.normal_img, creator.hover_img, creator.click_img}
+        Dim backs As Bitmap() = {EO_Editor.My.Resources.Resources.normal, EO_Editor.My.Resources.Resources.hover, EO_Editor.My.Resources.Resources.click}
+        creator.Button4.PerformClick()
+        For i As Integer = 0 To 2
+            Dim drawn As Bitmap = CType(boxes(i).Image, Bitmap)
+            Assert.Equal(boxes(i).Size, drawn.Size)
+            Assert.Equal(backs(i).GetPixel(66, 26).ToArgb(), drawn.GetPixel(66, 26).ToArgb())
+            Assert.NotEqual(backs(i).GetPixel(10, 10).ToArgb(), drawn.GetPixel(10, 10).ToArgb())
+        Next
     End Sub
 End Class
