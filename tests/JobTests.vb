@@ -86,7 +86,6 @@ Public Class JobTests
             Assert.Equal(New Size(3, 2), MyProject.Forms.Form2.PictureBox1.Image.Size)
             Assert.Equal(2, MyProject.Forms.Form2.ListBox1.Items.Count)
 
-            MyProject.Forms.Form2.PictureBox1.Image.Dispose()
             editor.Button2.PerformClick()
             Assert.False(File.Exists(folder & "/grass.png"))
             Assert.Empty(editor.ListBox1.Items)
