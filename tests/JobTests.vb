@@ -49,7 +49,7 @@ Public Class JobTests
         changer.autodetect()
         changer.PictureBox1.Image = Picture(5, 3, Color.White, Color.Black, 1, 1, 2)
         changer.autodetect()
-        Assert.Equal({Color.FromArgb(255, 255, 255, 255), Color.FromArgb(255, 0, 0, 0)}, changer.ListBox1.Items.Cast(Of Color)().OrderBy(Function(c) c.ToArgb()).Reverse())
+        Assert.Equal({Color.FromArgb(255, 255, 255, 255), Color.FromArgb(255, 0, 0, 0)}, changer.ListBox1.Items.Cast(Of Color)().OrderByDescending(Function(c) c.ToArgb()))
 
         Dim shown As Image = changer.PictureBox1.Image
         changer.ListBox1.SelectedItem = Color.FromArgb(255, 0, 0, 0)
