@@ -41,11 +41,11 @@ Public Class Form2
         Try
             Dim savediag As New SaveFileDialog
             savediag.Filter = "PNG Image|*.png"
-            savediag.ShowDialog()
-            ' A cancelled dialog leaves the file name empty, so Save throws and nothing is written.
+            ' A cancelled dialog writes nothing.
+            If savediag.ShowDialog() <> DialogResult.OK Then Exit Sub
             PictureBox1.Image.Save(savediag.FileName, System.Drawing.Imaging.ImageFormat.Png)
         Catch ex As Exception
-
+            MsgBox("Failed to save image! " & ex.Message)
         End Try
     End Sub
 End Class

@@ -79,10 +79,9 @@ Public Class Form5
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Try
             Dim load_text As New FontDialog
-            load_text.ShowDialog()
             ' The font is kept on the label so it previews there, and the draw methods read it
-            ' from the label.
-            Lbl_font.Font = load_text.Font
+            ' from the label; a cancelled dialog keeps the font.
+            If load_text.ShowDialog() = DialogResult.OK Then Lbl_font.Font = load_text.Font
         Catch ex As Exception
 
         End Try
@@ -91,14 +90,15 @@ Public Class Form5
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Try
             Dim save_ As New FolderBrowserDialog
-            save_.ShowDialog()
+            ' Without a chosen folder nothing is written.
+            If save_.ShowDialog() <> DialogResult.OK OrElse save_.SelectedPath = "" Then Exit Sub
             ' Each file is whatever its box currently shows, so saving before Draw writes the bare
             ' backgrounds. Files in the chosen folder with these names are replaced.
-            normal_img.Image.Save(save_.SelectedPath + "/" + "normal" + ".jpg")
-            hover_img.Image.Save(save_.SelectedPath + "/" + "hover" + ".jpg")
-            click_img.Image.Save(save_.SelectedPath + "/" + "click" + ".jpg")
+            normal_img.Image.Save(save_.SelectedPath + "/" + "normal" + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            hover_img.Image.Save(save_.SelectedPath + "/" + "hover" + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            click_img.Image.Save(save_.SelectedPath + "/" + "click" + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
         Catch ex As Exception
-
+            MsgBox("Failed to save images! " & ex.Message)
         End Try
 
     End Sub
@@ -107,7 +107,10 @@ Public Class Form5
         Try
             Dim replace_normal As New OpenFileDialog
             replace_normal.ShowDialog()
-            back_normal = CType(Image.FromFile(replace_normal.FileName), Bitmap)
+            ' A copy, so the file is not held open and can be saved over.
+            Using loaded As Image = Image.FromFile(replace_normal.FileName)
+                back_normal = New Bitmap(loaded)
+            End Using
             ' The preview shows the bare background until Draw is pressed again.
             normal_img.Image = back_normal
         Catch ex As Exception
@@ -120,7 +123,9 @@ Public Class Form5
         Try
             Dim replace_hover As New OpenFileDialog
             replace_hover.ShowDialog()
-            back_hover = CType(Image.FromFile(replace_hover.FileName), Bitmap)
+            Using loaded As Image = Image.FromFile(replace_hover.FileName)
+                back_hover = New Bitmap(loaded)
+            End Using
             hover_img.Image = back_hover
         Catch ex As Exception
 
@@ -133,7 +138,9 @@ Public Class Form5
         Try
             Dim replace_click As New OpenFileDialog
             replace_click.ShowDialog()
-            back_click = CType(Image.FromFile(replace_click.FileName), Bitmap)
+            Using loaded As Image = Image.FromFile(replace_click.FileName)
+                back_click = New Bitmap(loaded)
+            End Using
             click_img.Image = back_click
         Catch ex As Exception
 

@@ -8,8 +8,7 @@ Public Class GUI_editor
     Dim background As New Bitmap(My.Resources.simple_background_by_g123u_d429kq7)
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim dialog As New ColorDialog
-        dialog.ShowDialog()
-        rec_color.BackColor = dialog.Color
+        If dialog.ShowDialog() = DialogResult.OK Then rec_color.BackColor = dialog.Color
     End Sub
 
     ''' <summary>
@@ -58,8 +57,10 @@ Public Class GUI_editor
             dialog.Filter = "Images|*.png;*.jpg;*.bmp"
             dialog.ShowDialog()
             ' An empty or unreadable file name throws here, and the Catch keeps the previous
-            ' background.
+            ' background; a loaded one lets the previous one and its file go.
+            Dim previous As Bitmap = background
             background = New Bitmap(dialog.FileName)
+            previous.Dispose()
             MsgBox("Background uploaded: " & dialog.SafeFileName)
         Catch ex As Exception
 
@@ -141,7 +142,8 @@ Public Class GUI_editor
                 End Using
 
         End Select
-
+        brush.Dispose()
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bitmap1
 
     End Sub
@@ -159,13 +161,16 @@ Public Class GUI_editor
         Try
             Dim dialog As New SaveFileDialog
             dialog.Filter = "Images|*.png;*.bmp;*.jpg"
-            dialog.ShowDialog()
-            ' With nothing drawn yet, or with an empty file name, this throws and the Catch does
-            ' nothing.
-            PictureBox1.Image.Save(dialog.FileName)
+            If dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+            ' The file's extension picks its format. With nothing drawn yet this throws, and the
+            ' Catch says so.
+            Dim format As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Png
+            If dialog.FileName.ToLower().EndsWith(".bmp") Then format = System.Drawing.Imaging.ImageFormat.Bmp
+            If dialog.FileName.ToLower().EndsWith(".jpg") Then format = System.Drawing.Imaging.ImageFormat.Jpeg
+            PictureBox1.Image.Save(dialog.FileName, format)
             
         Catch ex As Exception
-
+            MsgBox("Failed to save image! " & ex.Message)
         End Try
     End Sub
 End Class

@@ -3,18 +3,18 @@ Public Class Itemnspell
         Try
             Dim opndiag As New OpenFileDialog
             opndiag.Title = "Open image"
-            opndiag.ShowDialog()
-            ' Loading before the question means a cancelled dialog (empty file name) throws here
-            ' and nothing changes.
+            ' A cancelled dialog changes nothing. Loading before the question means a file that is
+            ' no picture is reported before anything changes.
+            If opndiag.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim bmp1 As New Bitmap(opndiag.FileName)
             If MsgBox("Do you want to remove background color?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Form4.Show()
-                Form4.addimage(Image.FromFile(opndiag.FileName), "1")
+                Form4.addimage(bmp1, "1")
             Else
                 PictureBox1.Image = bmp1
             End If
         Catch ex As Exception
-
+            MsgBox("Unable to open picture! " & ex.Message)
         End Try
     End Sub
 
@@ -22,29 +22,27 @@ Public Class Itemnspell
         Try
             Dim opndiag As New OpenFileDialog
             opndiag.Title = "Open image"
-            opndiag.ShowDialog()
+            If opndiag.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim bmp1 As New Bitmap(opndiag.FileName)
             If MsgBox("Do you want to remove background color?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Form4.Show()
-                Form4.addimage(Image.FromFile(opndiag.FileName), "2")
+                Form4.addimage(bmp1, "2")
             Else
                 PictureBox2.Image = bmp1
             End If
         Catch ex As Exception
-
+            MsgBox("Unable to open picture! " & ex.Message)
         End Try
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim colordiag1 As New ColorDialog
-        colordiag1.ShowDialog()
-        PictureBox1.BackColor = colordiag1.Color
+        If colordiag1.ShowDialog() = DialogResult.OK Then PictureBox1.BackColor = colordiag1.Color
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim colordiag2 As New ColorDialog
-        colordiag2.ShowDialog()
-        PictureBox2.BackColor = colordiag2.Color
+        If colordiag2.ShowDialog() = DialogResult.OK Then PictureBox2.BackColor = colordiag2.Color
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -65,11 +63,11 @@ Public Class Itemnspell
         Try
             Dim savediag As New SaveFileDialog
             savediag.Filter = "BMP Image|*.bmp"
-            savediag.ShowDialog()
-            ' Before Create has run the image is Nothing, so the call throws and nothing is saved.
+            If savediag.ShowDialog() <> DialogResult.OK Then Exit Sub
+            ' Before Create has run the image is Nothing, so the call throws and the Catch says so.
             PictureBox3.Image.Save(savediag.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
         Catch ex As Exception
-
+            MsgBox("Failed to save icon! " & ex.Message)
         End Try
     End Sub
 
@@ -95,6 +93,9 @@ Public Class Itemnspell
                 g.DrawImage(PictureBox1.Image, 0, 0, 32, 32)
                 g.DrawImage(PictureBox2.Image, 32, 0, 32, 32)
             End Using
+            brush1.Dispose()
+            brush2.Dispose()
+            pen1.Dispose()
             PictureBox3.Image = bmp1
         Catch ex As Exception
             MsgBox("Unabled to draw picture!")
@@ -105,9 +106,10 @@ Public Class Itemnspell
         Try
             Dim savediag As New SaveFileDialog
             savediag.Filter = "PNG Image|*.png"
-            savediag.ShowDialog()
+            If savediag.ShowDialog() <> DialogResult.OK Then Exit Sub
             PictureBox3.Image.Save(savediag.FileName)
         Catch ex As Exception
+            MsgBox("Failed to save icon! " & ex.Message)
         End Try
     End Sub
 End Class

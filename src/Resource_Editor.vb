@@ -35,7 +35,8 @@ Public Class Resource_Editor
         ' The index is -1 after a Clear or when nothing is selected.
         If ListBox1.SelectedIndex = -1 Then Exit Sub
         ' The full path is rebuilt from the category folder and the listed name, so the folder
-        ' here must match the one used to fill the list.
+        ' here must match the one used to fill the list. The previous preview, and its file, go.
+        Dim previous As Image = PictureBox1.Image
         Select Case selected
             Case "tileset"
                 ' Image.FromFile keeps the file open for as long as the image is held.
@@ -54,6 +55,7 @@ Public Class Resource_Editor
             Case "faces"
                 PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/faces/" & ListBox1.Text)
         End Select
+        If previous IsNot Nothing AndAlso previous IsNot PictureBox1.Image Then previous.Dispose()
     End Sub
 
     Private Sub Resource_Editor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -65,6 +67,8 @@ Public Class Resource_Editor
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ListBox1.SelectedIndex = -1 Then Exit Sub
+        ' The picture that Form2 showed before, and its file, go once the new one is in place.
+        Dim previous As Image = Form2.PictureBox1.Image
         Select Case selected
             Case "tileset"
                 ' The window is shown first, the image is assigned next, and autodetect is called
@@ -97,6 +101,7 @@ Public Class Resource_Editor
                 Form2.PictureBox1.Image = Image.FromFile(Application.StartupPath & "/data files/graphics/faces/" & ListBox1.Text)
                 Form2.autodetect()
         End Select
+        If previous IsNot Nothing AndAlso previous IsNot Form2.PictureBox1.Image Then previous.Dispose()
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
@@ -176,13 +181,14 @@ Public Class Resource_Editor
     ''' new file appears.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Without a category there is no folder to add to.
+        If selected Is Nothing Then Exit Sub
         Try
             Dim FD As New OpenFileDialog
             ' Only .jpg, .bmp and .png files are offered.
             FD.Filter = "(Image Files)|*.jpg;*.bmp;*.png"
-            ' The dialog result is not tested. On Cancel, FileName is empty, CopyFile throws, and
-            ' the Catch shows the failure message.
-            FD.ShowDialog()
+            ' A cancelled dialog adds nothing.
+            If FD.ShowDialog() <> DialogResult.OK Then Exit Sub
             Select Case selected
                 Case "tileset"
                     ' SafeFileName is the bare file name, so the copy keeps its name. This
@@ -263,9 +269,8 @@ Public Class Resource_Editor
             ' "Added" is shown after the Select, whichever Case ran.
             MsgBox("Added")
         Catch ex As Exception
-            ' Every exception lands here, not only a name clash: a cancelled dialog, a missing
-            ' folder or a denied copy all show this message.
-            MsgBox("Failed to add file! Check if files already exists!")
+            ' Every exception lands here, not only a name clash, so its own message is shown.
+            MsgBox("Failed to add file! " & ex.Message)
         End Try
 
     End Sub

@@ -13,9 +13,10 @@ Public Class tomidi
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim save As New SaveFileDialog
         save.Filter = "MIDI file(*.mid) |*.mid"
-        ' The save dialog always opens first; without a picked file nothing is copied.
+        ' The save dialog always opens first; without a picked file nothing is copied. The dialog
+        ' has asked before an existing file is replaced.
         If save.ShowDialog() = DialogResult.OK AndAlso open.FileName <> "" Then
-            My.Computer.FileSystem.CopyFile(open.FileName, save.FileName)
+            My.Computer.FileSystem.CopyFile(open.FileName, save.FileName, True)
         End If
 
     End Sub

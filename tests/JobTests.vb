@@ -14,18 +14,42 @@ Public Class JobTests
         Return pic
     End Function
 
-    ''' <summary>Runs act, closing each message box that it shows.</summary>
-    Private Shared Sub Dismissing(ByVal act As Action)
+    ''' <summary>Runs act; each window that it shows modally takes the next of answers, or is closed once
+    ''' none is left. Returns how many windows it showed.</summary>
+    Private Shared Function Dismissing(ByVal act As Action, ByVal ParamArray answers As Action(Of Form)()) As Integer
+        Dim shown As New List(Of Form)
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
-                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                            box.Close()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not shown.Contains(f)).ToList()
+                                            shown.Add(box)
+                                            If shown.Count > answers.Length Then box.Close() Else box.BeginInvoke(answers(shown.Count - 1), box)
                                         Next
                                     End Sub
             closer.Start()
             act()
         End Using
-    End Sub
+        Return shown.Count
+    End Function
+
+    Private Shared Function Parts(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(part) {part}.Concat(Parts(part)))
+    End Function
+
+    ''' <summary>An answer that enters path in a file or folder dialog, where one is given, then clicks the
+    ''' button labelled label.</summary>
+    Private Shared Function Clicking(ByVal label As String, Optional ByVal path As String = Nothing) As Action(Of Form)
+        Return Sub(box)
+                   Dim tree As TreeView = Parts(box).OfType(Of TreeView)().FirstOrDefault()
+                   If path Is Nothing Then
+                   ElseIf tree IsNot Nothing Then
+                       ' Mono's folder dialog reads the path of the dialog that owns its tree.
+                       CallByName(tree.GetType().GetField("parentDialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(tree), "SelectedPath", CallType.Let, path)
+                   Else
+                       Parts(box).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   End If
+                   Parts(box).OfType(Of Button)().First(Function(b) b.Text = label).PerformClick()
+               End Sub
+    End Function
 
     <Fact>
     Public Sub StartButtonsOpenEachTool()
@@ -157,5 +181,30 @@ Public Class JobTests
             Assert.Equal(backs(i).GetPixel(66, 26).ToArgb(), drawn.GetPixel(66, 26).ToArgb())
             Assert.NotEqual(backs(i).GetPixel(10, 10).ToArgb(), drawn.GetPixel(10, 10).ToArgb())
         Next
+
+        ' A cancelled folder dialog writes nothing; a save that fails says so.
+        Dismissing(Sub() creator.Button5.PerformClick())
+        Assert.False(File.Exists("/normal.jpg"))
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder & "/normal.jpg")
+        Assert.Equal(2, Dismissing(Sub() creator.Button5.PerformClick(), Clicking("OK", folder)))
+        Directory.Delete(folder & "/normal.jpg")
+        Assert.Equal(1, Dismissing(Sub() creator.Button5.PerformClick(), Clicking("OK", folder)))
+        Assert.True(File.Exists(folder & "/click.jpg"))
+        Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub MidiExportWritesThePickedFileOverAnExistingOne()
+        Dim exporter As tomidi = MyProject.Forms.tomidi
+        exporter.Show()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(folder & "/song.mp3", "tune")
+        File.WriteAllText(folder & "/song.mid", "older")
+        Dismissing(Sub() exporter.Button1.PerformClick(), Clicking("Open", folder & "/song.mp3"))
+        Assert.Equal(2, Dismissing(Sub() exporter.Button2.PerformClick(), Clicking("Save", folder & "/song.mid"), Clicking("OK")))
+        Assert.Equal("tune", File.ReadAllText(folder & "/song.mid"))
+        Directory.Delete(folder, True)
     End Sub
 End Class
