@@ -40,11 +40,10 @@ Public Class JobTests
     Private Shared Function Clicking(ByVal label As String, Optional ByVal path As String = Nothing) As Action(Of Form)
         Return Sub(box)
                    Dim tree As TreeView = Parts(box).OfType(Of TreeView)().FirstOrDefault()
-                   If path Is Nothing Then
-                   ElseIf tree IsNot Nothing Then
+                   If path IsNot Nothing AndAlso tree IsNot Nothing Then
                        ' Mono's folder dialog reads the path of the dialog that owns its tree.
                        CallByName(tree.GetType().GetField("parentDialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(tree), "SelectedPath", CallType.Let, path)
-                   Else
+                   ElseIf path IsNot Nothing Then
                        Parts(box).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                    End If
                    Parts(box).OfType(Of Button)().First(Function(b) b.Text = label).PerformClick()
@@ -203,6 +202,7 @@ Public Class JobTests
         File.WriteAllText(folder & "/song.mp3", "tune")
         File.WriteAllText(folder & "/song.mid", "older")
         Dismissing(Sub() exporter.Button1.PerformClick(), Clicking("Open", folder & "/song.mp3"))
+        ' The save dialog asks before it replaces song.mid, and OK answers it.
         Assert.Equal(2, Dismissing(Sub() exporter.Button2.PerformClick(), Clicking("Save", folder & "/song.mid"), Clicking("OK")))
         Assert.Equal("tune", File.ReadAllText(folder & "/song.mid"))
         Directory.Delete(folder, True)
