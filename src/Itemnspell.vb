@@ -81,7 +81,6 @@ Public Class Itemnspell
             Dim bmp1 As New Bitmap(64, 32)
             Dim brush1 As Brush = New SolidBrush(PictureBox1.BackColor)
             Dim brush2 As Brush = New SolidBrush(PictureBox2.BackColor)
-            Dim pen1 As New Pen(PictureBox1.BackColor)
             Using g As Graphics = Graphics.FromImage(bmp1)
                 ' Backgrounds are filled before the images are drawn so transparent pixels in the
                 ' pictures show the chosen colour. Drawing in the other order would cover the
@@ -95,7 +94,6 @@ Public Class Itemnspell
             End Using
             brush1.Dispose()
             brush2.Dispose()
-            pen1.Dispose()
             PictureBox3.Image = bmp1
         Catch ex As Exception
             MsgBox("Unabled to draw picture!")
